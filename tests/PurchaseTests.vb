@@ -46,4 +46,20 @@ Public Class PurchaseTests
         Dim s As New My.MySettings
         Assert.Equal({"0", "", "false"}, {s.SMSremaining, s.edition, s.setup})
     End Sub
+
+    <Fact>
+    Public Sub PaidPhoneNumberMailsTheActivationRequest()
+        Dim s As New My.MySettings
+        s.UIN = "UIN-4711"
+        s.Save()
+        Land(Buy("Texting Phone Number"), Pages & "paymentsuccess.html")
+        Dim mail = IO.File.ReadAllText(Assert.Single(IO.Directory.GetFiles(Environment.GetEnvironmentVariable("MAILBOX") & "/new")))
+        Assert.Contains("Subject: Telephone Activation Request", mail)
+        Assert.Contains("From: registration@messaging.example", mail)
+        Assert.Contains("To: registration@messaging.example", mail)
+        Assert.Equal("UIN-4711", mail.Substring(mail.IndexOf(vbLf & vbLf)).Trim())
+        s = New My.MySettings
+        Assert.Equal({"true", "false"}, {s.PhoneNumberBuy, s.PhoneNumberActivated})
+        Assert.Equal("Your number will be activated in the next 24 hours.", My.MyProject.Forms.Dialog10.Label4.Text)
+    End Sub
 End Class
