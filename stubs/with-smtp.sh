@@ -3,7 +3,7 @@
 # on this machine, its Maildir in $MAILBOX; ends that server after.
 set -e
 d=$(mktemp -d)
-openssl req -x509 -newkey rsa:2048 -nodes -subj /CN=BusinessMessage-test-CA -days 2 -keyout $d/ca.key -out $d/ca.crt 2>/dev/null
+openssl req -x509 -newkey rsa:2048 -nodes -subj /CN=BusinessMessage-test-CA-$(date +%s%N) -days 2 -keyout $d/ca.key -out $d/ca.crt 2>/dev/null
 openssl req -newkey rsa:2048 -nodes -subj /CN=smtp.gmail.com -keyout $d/srv.key -out $d/srv.csr 2>/dev/null
 openssl x509 -req -in $d/srv.csr -CA $d/ca.crt -CAkey $d/ca.key -CAcreateserial -days 2 -out $d/srv.crt \
   -extfile <(echo subjectAltName=DNS:smtp.gmail.com) 2>/dev/null
